@@ -1,4 +1,4 @@
-Module DataStructure
+Partial Module DataStructure
 
     ''' <summary>
     ''' Only 0 to 11 are mapped, with 0 standing where 12 might be expected. 12 and any other value

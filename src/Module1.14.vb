@@ -2,7 +2,7 @@
 ''' Module members are shared and can be called from anywhere in the project without naming the
 ''' module, so PosCell is used simply as PosCell(n).
 ''' </summary>
-Module Module1
+Partial Module Module1
 
     ''' <summary>
     ''' Returns the Location of the label whose name ends in Number, so cell n is always read from

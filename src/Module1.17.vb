@@ -1,9 +1,4 @@
-Module Module1
-    Public Structure AngelKing_Structure
-        Dim Name As String
-        Dim Tribe As String
-        Dim Direction As String
-    End Structure
+Partial Module Module1
 
     Public Sub SetPlanet(ByVal Planet As String)
         Dim RulingPlanet, HourNo, CurrentPlanet As Integer

@@ -5,6 +5,9 @@ Partial Module Module1
         Dim Angel As String
         Dim Enochian As String
         Dim King As String
+        Dim Name As String
+        Dim Tribe As String
+        Dim Direction As String
     End Structure
     ''' <summary>
     ''' Bounds are inclusive in VB, so (98) gives 99 slots, 0 to 98, and AngelKing(12) gives 13.
