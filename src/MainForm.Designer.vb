@@ -6740,7 +6740,7 @@ Partial Class MainForm
         Me.LatitudeLabel.Name = "LatitudeLabel"
         Me.LatitudeLabel.Size = New System.Drawing.Size(60, 20)
         Me.LatitudeLabel.TabIndex = 741
-        Me.LatitudeLabel.Text = "30°N"
+        Me.LatitudeLabel.Text = "26°N"
         '
         'LongitudeLabel
         '

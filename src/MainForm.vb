@@ -5,6 +5,7 @@ Public Class MainForm
     ''' </summary>
     Public KerubicToggle As Boolean
     Private Element As String
+    ' Hours from UTC; the window opens on Aegyptus.
     Private TimeZoneHours As Double = 2
     ' The animation count: which Animatron entry, and where in it, Timer1 paints next.
     Private AnimationEntry, AnimationPosition As Integer
