@@ -17,35 +17,37 @@ Public Class MainForm
             ChangeSize(New Size(20, 20), N)
             AddHandler Controls("Label" & N).Click, AddressOf Cell_Click
         Next
-        AddHandler Zoom.ValueChanged, AddressOf Zoom_ValueChanged
+        AddHandler Zoom.ValueChanged, AddressOf LayOut
         WaterButton.BackColor = Palette.Water
         FireButton.BackColor = Palette.Fire
         EarthButton.BackColor = Palette.Earth
         AirButton.BackColor = Palette.Air
         Button30.BackColor = Palette.Spirit
-        Repaint()
+        LayOut()
         ComboBox1.SelectedIndex = 0
         RefreshSunset()
     End Sub
 
     ''' <summary>
-    ''' Lays cells 1-675 out for the zoom, 25 to a row numbered from the right, and paints each
-    ''' tablet in its button's colour.
+    ''' Lays cells 1-675 out for the zoom, 25 to a row numbered from the right, and repaints.
     ''' </summary>
-    Private Sub Repaint()
+    Private Sub LayOut()
         For N = 1 To 675
             Changepos(New Point(12 + (24 - (N - 1) Mod 25) * 20, 12 + ((N - 1) \ 25) * 20), N)
         Next
+        Repaint()
+    End Sub
+
+    ''' <summary>
+    ''' Paints each tablet in its button's colour, showing only the zoom's cells.
+    ''' </summary>
+    Private Sub Repaint()
         Water(WaterButton.BackColor)
         Fire(FireButton.BackColor)
         Earth(EarthButton.BackColor)
         Air(AirButton.BackColor)
         Spirit(Button30.BackColor)
         SpiritText(Color.Black)
-    End Sub
-
-    Private Sub Zoom_ValueChanged(sender As Object, e As EventArgs)
-        Repaint()
     End Sub
 
     Private Sub ElementButton_Click(sender As Object, e As EventArgs) Handles WaterButton.Click, FireButton.Click, EarthButton.Click, AirButton.Click, Button30.Click
