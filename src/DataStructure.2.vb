@@ -53,16 +53,16 @@ Partial Module DataStructure
             .Taurus = Color.OrangeRed
             .Mercury = Color.Gold
             .Gemini = Color.DarkOrange
-            .Venus = Color.FromArgb(&H2C8139)       ' Forest Green
-            .Cancer = Color.FromArgb(&HFF7E00)      ' Orange
+            .Venus = Color.FromArgb(&HFF2C8139)     ' Forest Green
+            .Cancer = Color.FromArgb(&HFFFF7E00)    ' Orange
             .Fire = Color.DarkRed
-            .Mars = Color.FromArgb(&HFF2400)
-            .Leo = Color.FromArgb(&HFDE910)
+            .Mars = Color.FromArgb(&HFFFF2400)
+            .Leo = Color.FromArgb(&HFFFDE910)
             .Jupiter = Color.Violet
             .Virgo = Color.YellowGreen
             .Saturn = Color.Indigo
-            .Libra = Color.FromArgb(&H2C8139)       ' Forest Green
-            .Scorpio = Color.FromArgb(&HA693)
+            .Libra = Color.FromArgb(&HFF2C8139)     ' Forest Green
+            .Scorpio = Color.FromArgb(&HFF00A693)
             .Sagittarius = Color.RoyalBlue
             .Capricorn = Color.Indigo
             .Aquarius = Color.DarkViolet
@@ -181,9 +181,9 @@ Partial Module DataStructure
             Return ""
         End If
 
-        ' This brings the time into the range 0 to 24. Exactly 24 is left as it is, and -2.5
+        ' This brings the time into the range 0 to just under 24. Exactly 24 becomes 0, and -2.5
         ' becomes 21.5.
-        While ExactTime > 24
+        While ExactTime >= 24
             ExactTime = ExactTime - 24
         End While
         While ExactTime < 0
@@ -195,22 +195,20 @@ Partial Module DataStructure
         ' Minutes are truncated, not rounded. For 13.9999 this gives 13 hours and 59 minutes.
         minutes = CInt(Math.Floor((ExactTime - hours) * 60))
         modifier = ""
-        ' Daylight saving is added after the range is fixed, so hours can reach 25.
-        If MainForm.DayLightCheckBox.Checked Then hours = hours + 1
+        ' Daylight saving is added after the range is fixed, so 23 turns over to 0.
+        If MainForm.DayLightCheckBox.Checked Then hours = (hours + 1) Mod 24
 
         ' When CheckBox2 is unchecked, the time is shown in 12-hour form.
         If MainForm.CheckBox2.Checked = False Then
             modifier = " am"
-            If hours > 12 Then
+            If hours >= 12 Then
                 hours = hours - 12
                 modifier = " pm"
             End If
 
-            ' This second step handles 25, left by daylight saving on 24: 25 becomes 13, then 1
-            ' am.
-            If hours > 12 Then
-                hours = hours - 12
-                modifier = " am"
+            ' This second step shows hour 0 of either half as 12: midnight is 12 am, noon 12 pm.
+            If hours = 0 Then
+                hours = 12
             End If
         End If
         ' Str puts a leading space before non-negative numbers, and Mid drops it. Right then pads

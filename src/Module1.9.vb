@@ -13,6 +13,17 @@ Partial Module Module1
             ' Only ForeColor changes in this branch. BackColor keeps whatever value it already
             ' had, so a label that an earlier call turned white keeps a white background after
             ' switching back to zoom 3 or 8.
+            My.Forms.MainForm.Label38.ForeColor = colore
+            My.Forms.MainForm.Label213.ForeColor = colore
+            My.Forms.MainForm.Label345.ForeColor = colore
+            My.Forms.MainForm.Label344.ForeColor = colore
+            My.Forms.MainForm.Label332.ForeColor = colore
+            My.Forms.MainForm.Label331.ForeColor = colore
+            My.Forms.MainForm.Label463.ForeColor = colore
+            My.Forms.MainForm.Label513.ForeColor = colore
+            My.Forms.MainForm.Label638.ForeColor = colore
+            My.Forms.MainForm.Label338.ForeColor = colore
+            My.Forms.MainForm.Label163.ForeColor = colore
             My.Forms.MainForm.Label13.ForeColor = colore
             My.Forms.MainForm.Label88.ForeColor = colore
             My.Forms.MainForm.Label363.ForeColor = colore

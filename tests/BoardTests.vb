@@ -22,6 +22,7 @@ Public Class BoardTests
                        Assert.Equal(GridPoint(14) + New Size(-2, 1), PosCell(14))
                        Assert.Equal(Window.Form.AirButton.BackColor, ColourCell(14))
                        Assert.Equal(Color.Black, Window.Form.Label13.ForeColor)
+                       Assert.Equal(Color.Black, Window.Form.Label38.ForeColor)
                    End Sub)
     End Sub
 

@@ -47,12 +47,18 @@ Public Class PlanetaryHourTests
                        Assert.Equal("09:30 pm", ToTime(-2.5))
                        Assert.Equal("01:59 pm", ToTime(13.9999))
                        Assert.Equal("", ToTime(Double.NaN))
+                       Assert.Equal("12:15 pm", ToTime(12.25))
+                       Assert.Equal("12:15 am", ToTime(0.25))
+                       Assert.Equal("12:00 am", ToTime(24))
                        F.CheckBox2.Checked = True
                        Assert.Equal("13:30", ToTime(13.5))
                        F.DayLightCheckBox.Checked = True
                        Assert.Equal("14:30", ToTime(13.5))
+                       Assert.Equal("00:30", ToTime(23.5))
                        F.CheckBox2.Checked = False
                        Assert.Equal("01:00 am", ToTime(24))
+                       Assert.Equal("12:30 am", ToTime(23.5))
+                       Assert.Equal("12:30 pm", ToTime(11.5))
                        F.DayLightCheckBox.Checked = False
                    End Sub)
     End Sub

@@ -28,6 +28,9 @@ Public Class RegionTests
                            Assert.Equal(ColorDarker(Palette.Water, 100), ColourCell(Cell))
                        Next
                        Assert.Equal(Palette.Water, ColourCell(11))
+                       ' Region 35 is ruled by the twelfth king.
+                       Window.Click(Window.Form.Label383)
+                       Assert.Contains("Angel King CADAAMP," & vbCrLf & "who also rules over the Israelite tribe of Benjamin.", Window.Form.UserOutput.Text)
                    End Sub)
     End Sub
 

@@ -17,6 +17,9 @@ Public Class StartTests
                        Assert.Equal(Palette.Earth, ColourCell(364))
                        Assert.Equal(Palette.Spirit, ColourCell(13))
                        Assert.Equal(Palette.Spirit, ColourCell(338))
+                       For Each Opaque In {Palette.Venus, Palette.Cancer, Palette.Mars, Palette.Leo, Palette.Libra, Palette.Scorpio}
+                           Assert.Equal(255, CInt(Opaque.A))
+                       Next
                    End Sub)
     End Sub
 
