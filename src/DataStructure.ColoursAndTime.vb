@@ -198,8 +198,8 @@ Partial Module DataStructure
         ' Daylight saving is added after the range is fixed, so 23 turns over to 0.
         If MainForm.DayLightCheckBox.Checked Then hours = (hours + 1) Mod 24
 
-        ' When CheckBox2 is unchecked, the time is shown in 12-hour form.
-        If MainForm.CheckBox2.Checked = False Then
+        ' When TwentyFourHourCheckBox is unchecked, the time is shown in 12-hour form.
+        If MainForm.TwentyFourHourCheckBox.Checked = False Then
             modifier = " am"
             If hours >= 12 Then
                 hours = hours - 12

@@ -758,7 +758,7 @@ Partial Class MainForm
         Me.WaterButton = New System.Windows.Forms.Button()
         Me.EarthButton = New System.Windows.Forms.Button()
         Me.FireButton = New System.Windows.Forms.Button()
-        Me.Button30 = New System.Windows.Forms.Button()
+        Me.SpiritButton = New System.Windows.Forms.Button()
         Me.GoldenDawnButton = New System.Windows.Forms.Button()
         Me.EnochianCheckBox = New System.Windows.Forms.CheckBox()
         Me.TitleOutput = New System.Windows.Forms.Label()
@@ -779,11 +779,11 @@ Partial Class MainForm
         Me.PlanetBar = New System.Windows.Forms.TrackBar()
         Me.WeekdayBar = New System.Windows.Forms.TrackBar()
         Me.DayLightCheckBox = New System.Windows.Forms.CheckBox()
-        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.TwentyFourHourCheckBox = New System.Windows.Forms.CheckBox()
+        Me.GematriaTableBox = New System.Windows.Forms.ComboBox()
         Me.GematriaBox = New System.Windows.Forms.TextBox()
         Me.GematriaOutput = New System.Windows.Forms.Label()
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.AnimationTimer = New System.Windows.Forms.Timer(Me.components)
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
         CType(Me.Zoom, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MapBox, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -6680,14 +6680,14 @@ Partial Class MainForm
         Me.FireButton.Text = "Fire"
         Me.FireButton.UseVisualStyleBackColor = False
         '
-        'Button30
+        'SpiritButton
         '
-        Me.Button30.Location = New System.Drawing.Point(850, 60)
-        Me.Button30.Name = "Button30"
-        Me.Button30.Size = New System.Drawing.Size(75, 23)
-        Me.Button30.TabIndex = 735
-        Me.Button30.Text = "Spirit"
-        Me.Button30.UseVisualStyleBackColor = False
+        Me.SpiritButton.Location = New System.Drawing.Point(850, 60)
+        Me.SpiritButton.Name = "SpiritButton"
+        Me.SpiritButton.Size = New System.Drawing.Size(75, 23)
+        Me.SpiritButton.TabIndex = 735
+        Me.SpiritButton.Text = "Spirit"
+        Me.SpiritButton.UseVisualStyleBackColor = False
         '
         'GoldenDawnButton
         '
@@ -6870,25 +6870,25 @@ Partial Class MainForm
         Me.DayLightCheckBox.Text = "Daylight saving"
         Me.DayLightCheckBox.UseVisualStyleBackColor = True
         '
-        'CheckBox2
+        'TwentyFourHourCheckBox
         '
-        Me.CheckBox2.AutoSize = True
-        Me.CheckBox2.Location = New System.Drawing.Point(850, 530)
-        Me.CheckBox2.Name = "CheckBox2"
-        Me.CheckBox2.Size = New System.Drawing.Size(90, 17)
-        Me.CheckBox2.TabIndex = 756
-        Me.CheckBox2.Text = "24-hour clock"
-        Me.CheckBox2.UseVisualStyleBackColor = True
+        Me.TwentyFourHourCheckBox.AutoSize = True
+        Me.TwentyFourHourCheckBox.Location = New System.Drawing.Point(850, 530)
+        Me.TwentyFourHourCheckBox.Name = "TwentyFourHourCheckBox"
+        Me.TwentyFourHourCheckBox.Size = New System.Drawing.Size(90, 17)
+        Me.TwentyFourHourCheckBox.TabIndex = 756
+        Me.TwentyFourHourCheckBox.Text = "24-hour clock"
+        Me.TwentyFourHourCheckBox.UseVisualStyleBackColor = True
         '
-        'ComboBox1
+        'GematriaTableBox
         '
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Items.AddRange(New Object() {"GEMATRIC VALUE", "HEBREW TRANSLATION VALUE", "GREEK TRANSLATION VALUE", "ENGLISH TRANSLATION VALUE", "GOLDEN DAWN VALUE", "AURUM SOLIS", "ALEISTER CROWLEY VALUE"})
-        Me.ComboBox1.Location = New System.Drawing.Point(530, 555)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(200, 21)
-        Me.ComboBox1.TabIndex = 757
+        Me.GematriaTableBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.GematriaTableBox.FormattingEnabled = True
+        Me.GematriaTableBox.Items.AddRange(New Object() {"GEMATRIC VALUE", "HEBREW TRANSLATION VALUE", "GREEK TRANSLATION VALUE", "ENGLISH TRANSLATION VALUE", "GOLDEN DAWN VALUE", "AURUM SOLIS", "ALEISTER CROWLEY VALUE"})
+        Me.GematriaTableBox.Location = New System.Drawing.Point(530, 555)
+        Me.GematriaTableBox.Name = "GematriaTableBox"
+        Me.GematriaTableBox.Size = New System.Drawing.Size(200, 21)
+        Me.GematriaTableBox.TabIndex = 757
         '
         'GematriaBox
         '
@@ -6904,9 +6904,9 @@ Partial Class MainForm
         Me.GematriaOutput.Size = New System.Drawing.Size(80, 20)
         Me.GematriaOutput.TabIndex = 759
         '
-        'Timer1
+        'AnimationTimer
         '
-        Me.Timer1.Interval = 200
+        Me.AnimationTimer.Interval = 200
         '
         'MainForm
         '
@@ -6914,8 +6914,8 @@ Partial Class MainForm
         Me.ClientSize = New System.Drawing.Size(1000, 590)
         Me.Controls.Add(Me.GematriaOutput)
         Me.Controls.Add(Me.GematriaBox)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.CheckBox2)
+        Me.Controls.Add(Me.GematriaTableBox)
+        Me.Controls.Add(Me.TwentyFourHourCheckBox)
         Me.Controls.Add(Me.DayLightCheckBox)
         Me.Controls.Add(Me.WeekdayBar)
         Me.Controls.Add(Me.PlanetBar)
@@ -6936,7 +6936,7 @@ Partial Class MainForm
         Me.Controls.Add(Me.TitleOutput)
         Me.Controls.Add(Me.EnochianCheckBox)
         Me.Controls.Add(Me.GoldenDawnButton)
-        Me.Controls.Add(Me.Button30)
+        Me.Controls.Add(Me.SpiritButton)
         Me.Controls.Add(Me.FireButton)
         Me.Controls.Add(Me.EarthButton)
         Me.Controls.Add(Me.WaterButton)
@@ -8420,7 +8420,7 @@ Partial Class MainForm
     Friend WithEvents WaterButton As System.Windows.Forms.Button
     Friend WithEvents EarthButton As System.Windows.Forms.Button
     Friend WithEvents FireButton As System.Windows.Forms.Button
-    Friend WithEvents Button30 As System.Windows.Forms.Button
+    Friend WithEvents SpiritButton As System.Windows.Forms.Button
     Friend WithEvents GoldenDawnButton As System.Windows.Forms.Button
     Friend WithEvents EnochianCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents TitleOutput As System.Windows.Forms.Label
@@ -8441,10 +8441,10 @@ Partial Class MainForm
     Friend WithEvents PlanetBar As System.Windows.Forms.TrackBar
     Friend WithEvents WeekdayBar As System.Windows.Forms.TrackBar
     Friend WithEvents DayLightCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TwentyFourHourCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GematriaTableBox As System.Windows.Forms.ComboBox
     Friend WithEvents GematriaBox As System.Windows.Forms.TextBox
     Friend WithEvents GematriaOutput As System.Windows.Forms.Label
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents AnimationTimer As System.Windows.Forms.Timer
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
 End Class

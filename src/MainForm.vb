@@ -7,7 +7,7 @@ Public Class MainForm
     Private Element As String
     ' Hours from UTC; the window opens on Aegyptus.
     Private TimeZoneHours As Double = 2
-    ' The animation count: which Animatron entry, and where in it, Timer1 paints next.
+    ' The animation count: which Animatron entry, and where in it, AnimationTimer paints next.
     Private AnimationEntry, AnimationPosition As Integer
 
     Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -22,9 +22,9 @@ Public Class MainForm
         FireButton.BackColor = Palette.Fire
         EarthButton.BackColor = Palette.Earth
         AirButton.BackColor = Palette.Air
-        Button30.BackColor = Palette.Spirit
+        SpiritButton.BackColor = Palette.Spirit
         LayOut()
-        ComboBox1.SelectedIndex = 0
+        GematriaTableBox.SelectedIndex = 0
         RefreshSunset()
     End Sub
 
@@ -46,11 +46,11 @@ Public Class MainForm
         Fire(FireButton.BackColor)
         Earth(EarthButton.BackColor)
         Air(AirButton.BackColor)
-        Spirit(Button30.BackColor)
+        Spirit(SpiritButton.BackColor)
         SpiritText(Color.Black)
     End Sub
 
-    Private Sub ElementButton_Click(sender As Object, e As EventArgs) Handles WaterButton.Click, FireButton.Click, EarthButton.Click, AirButton.Click, Button30.Click
+    Private Sub ElementButton_Click(sender As Object, e As EventArgs) Handles WaterButton.Click, FireButton.Click, EarthButton.Click, AirButton.Click, SpiritButton.Click
         ColorDialog1.Color = sender.BackColor
         If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return
         sender.BackColor = ColorDialog1.Color
@@ -74,19 +74,19 @@ Public Class MainForm
         AnimationEntry = 1
         AnimationPosition = 1
         Animate(sender)
-        Timer1.Start()
+        AnimationTimer.Start()
     End Sub
 
     ''' <summary>
     ''' Darkens the next cell of the regions in Animatron, and stops after the last one.
     ''' </summary>
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+    Private Sub AnimationTimer_Tick(sender As Object, e As EventArgs) Handles AnimationTimer.Tick
         If AnimationPosition > Len(Animatron(AnimationEntry)) Then
             AnimationEntry += 1
             AnimationPosition = 1
         End If
         If Animatron(AnimationEntry) = "" Then
-            Timer1.Stop()
+            AnimationTimer.Stop()
             Return
         End If
         ChangeColourCell(ColorDarker(ColorAttrib(UCase(Element)), 100), Val(Mid(Animatron(AnimationEntry), AnimationPosition, 3)))
@@ -146,7 +146,7 @@ Public Class MainForm
         SetWeekday(Str(Weekday(PlanetaryDay, FirstDayOfWeek.Monday)))
     End Sub
 
-    Private Sub ClockCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles DayLightCheckBox.CheckedChanged, CheckBox2.CheckedChanged
+    Private Sub ClockCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles DayLightCheckBox.CheckedChanged, TwentyFourHourCheckBox.CheckedChanged
         RefreshSunset()
     End Sub
 
@@ -174,7 +174,7 @@ Public Class MainForm
         UserOutput.Text = "The Aethyr " & Aethyr(AethyrBar.Value) & ", number " & ToLatin(AethyrBar.Value) & "," & vbCrLf & "has" & Str(AethyrServants(AethyrBar.Value)) & " servants."
     End Sub
 
-    Private Sub Gematria_Changed(sender As Object, e As EventArgs) Handles GematriaBox.TextChanged, ComboBox1.SelectedIndexChanged
+    Private Sub Gematria_Changed(sender As Object, e As EventArgs) Handles GematriaBox.TextChanged, GematriaTableBox.SelectedIndexChanged
         GematriaOutput.Text = GematricValue(GematriaBox.Text)
     End Sub
 

@@ -105,9 +105,9 @@ Partial Module Module1
     ''' 663) and row 14 (326 to 350), the cross between the four blocks.
     ''' </summary>
     Public Sub Spirit(ByVal colore As Color)
-        MainForm.Button30.BackColor = colore
+        MainForm.SpiritButton.BackColor = colore
         ' Unlike the four blocks, the labels get the colour only at zoom 8 or 3. A colour picked
-        ' at another zoom reaches only Button30 until Spirit runs again at a visible zoom.
+        ' at another zoom reaches only SpiritButton until Spirit runs again at a visible zoom.
         If MainForm.Zoom.Value = 8 Or MainForm.Zoom.Value = 3 Then
             MainForm.Label38.BackColor = colore
             MainForm.Label63.BackColor = colore

@@ -1,7 +1,7 @@
 Partial Module Module1
 
     ''' <summary>
-    ''' Sums one value per character of Text, using the table picked by MainForm.ComboBox1's text.
+    ''' Sums one value per character of Text, using the table picked by MainForm.GematriaTableBox's text.
     ''' Letters match regardless of case, and any character a table does not list adds zero. For
     ''' example, "abba" under HEBREW TRANSLATION VALUE gives 1 + 2 + 2 + 1 = 6. If the combo text
     ''' matches no table, every character adds zero and the result is 0.
@@ -22,7 +22,7 @@ Partial Module Module1
             Add = 0
             ' Table names are matched against the exact combo item text, so renaming an item in
             ' the list needs the same change here.
-            Select Case MainForm.ComboBox1.Text
+            Select Case MainForm.GematriaTableBox.Text
                 Case "GEMATRIC VALUE"
                     Select Case UCase(Mid(Text, I, 1))
                         Case "D" : Add = 4

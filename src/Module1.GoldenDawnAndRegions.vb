@@ -180,7 +180,7 @@ Partial Module Module1
             MainForm.TitleOutput.Text = PTName(PTn)
             If PTn = 92 Then
                 MainForm.UserOutput.Text = "The name of the Governor is PARAOAN." & vbCrLf & vbCrLf & "Every letter in PARAOAN is a living fire but all of one quality and of one Creation." & vbCrLf & vbCrLf & "But unto N is delivered a viol of Destruction."
-                MainForm.Timer1.Start()
+                MainForm.AnimationTimer.Start()
             Else
                 MainForm.UserOutput.Text = "World region number" & Str(PTn) & " with the divine name of " & PTName(PTn) & "," & vbCrLf & "whose name imposed by men is " & HumanName(PTn) & "." & vbCrLf & vbCrLf & "It has" & Str(PTServants(PTn)) & " good servants" & vbCrLf & "and it is ruled by the Angel King " & AngelKing(PTAngelKing(PTn)).Name & "," & vbCrLf & "who also rules over the Israelite tribe of " & AngelKing(PTAngelKing(PTn)).Tribe & "."
                 Dim longFactor As Double, longitude As Double, GMTadj As Double
@@ -199,7 +199,7 @@ Partial Module Module1
                     MainForm.SetTimeZone(GMTadj)
                 End If
                 MainForm.DisplayMap(DataStructure.LocationPlace(PTn).Latitude, DataStructure.LocationPlace(PTn).Longitude)
-                MainForm.Timer1.Start()
+                MainForm.AnimationTimer.Start()
             End If
         End If
         If PTn < 90 And PTn > 0 Then

@@ -40,10 +40,10 @@ Public Class CallTests
     Public Sub GematriaOutputCountsTheWordUnderTheChosenTable()
         Window.Run(Sub()
                        Dim F = Window.Form
-                       F.ComboBox1.SelectedItem = "HEBREW TRANSLATION VALUE"
+                       F.GematriaTableBox.SelectedItem = "HEBREW TRANSLATION VALUE"
                        F.GematriaBox.Text = "abba"
                        Assert.Equal("6", F.GematriaOutput.Text)
-                       F.ComboBox1.SelectedItem = "GEMATRIC VALUE"
+                       F.GematriaTableBox.SelectedItem = "GEMATRIC VALUE"
                        Assert.Equal("22", F.GematriaOutput.Text)
                        F.GematriaBox.Text = ""
                        Assert.Equal("0", F.GematriaOutput.Text)
@@ -59,7 +59,7 @@ Public Class CallTests
         Dim JKUWYValues = {560, 840, 840, 52, 0, 0, 0}
         Window.Run(Sub()
                        For T = 0 To 6
-                           Window.Form.ComboBox1.SelectedItem = Tables(T)
+                           Window.Form.GematriaTableBox.SelectedItem = Tables(T)
                            Assert.Equal(Values(T), GematricValue("zax@ 9"))
                            Assert.Equal(JKUWYValues(T), GematricValue("JKUWY"))
                        Next

@@ -29,13 +29,13 @@ Public Class PlanetaryHourTests
                        F.PlanetBox.SelectedItem = "MARS"
                        Assert.Equal("HOUR OF MARS", F.PlanetLabel.Text)
                        Assert.Equal((4 - InStr(Planets, F.PHour1.Text) + 7) Mod 7 + 1, F.PlanetBar.Value)
-                       F.CheckBox2.Checked = True
+                       F.TwentyFourHourCheckBox.Checked = True
                        Assert.Matches("^\d\d:\d\d$", F.SunriseLabel.Text)
                        Dim Standard = Hours(F.SunriseLabel.Text)
                        F.DayLightCheckBox.Checked = True
                        Assert.Equal(Standard + 1, Hours(F.SunriseLabel.Text), 3)
                        F.DayLightCheckBox.Checked = False
-                       F.CheckBox2.Checked = False
+                       F.TwentyFourHourCheckBox.Checked = False
                    End Sub)
     End Sub
 
@@ -50,12 +50,12 @@ Public Class PlanetaryHourTests
                        Assert.Equal("12:15 pm", ToTime(12.25))
                        Assert.Equal("12:15 am", ToTime(0.25))
                        Assert.Equal("12:00 am", ToTime(24))
-                       F.CheckBox2.Checked = True
+                       F.TwentyFourHourCheckBox.Checked = True
                        Assert.Equal("13:30", ToTime(13.5))
                        F.DayLightCheckBox.Checked = True
                        Assert.Equal("14:30", ToTime(13.5))
                        Assert.Equal("00:30", ToTime(23.5))
-                       F.CheckBox2.Checked = False
+                       F.TwentyFourHourCheckBox.Checked = False
                        Assert.Equal("01:00 am", ToTime(24))
                        Assert.Equal("12:30 am", ToTime(23.5))
                        Assert.Equal("12:30 pm", ToTime(11.5))
@@ -82,14 +82,14 @@ Public Class PlanetaryHourTests
     Public Sub SunRisesAndSetsAboutSixAtTheEquatorAndEarlierToTheEast()
         Window.Run(Sub()
                        Dim F = Window.Form
-                       F.CheckBox2.Checked = True
+                       F.TwentyFourHourCheckBox.Checked = True
                        SetPlace("0°N", "0°E", 0)
                        Dim Sunrise = Hours(F.SunriseLabel.Text), Sunset = Hours(F.SunsetLabel.Text)
                        Assert.InRange(Sunrise, 5.6, 6.4)
                        Assert.InRange(Sunset - Sunrise, 12.0, 12.25)
                        SetPlace("0°N", "15°E", 0)
                        Assert.InRange(Hours(F.SunriseLabel.Text), Sunrise - 1.05, Sunrise - 0.95)
-                       F.CheckBox2.Checked = False
+                       F.TwentyFourHourCheckBox.Checked = False
                    End Sub)
     End Sub
 

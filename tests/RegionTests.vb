@@ -22,7 +22,7 @@ Public Class RegionTests
                        Assert.Equal("LIL", Window.Form.ClaveButton.Text)
                        Assert.Equal(Palette.Water, ColourCell(10))
                    End Sub)
-        Window.WaitFor(Function() Not Window.Form.Timer1.Enabled)
+        Window.WaitFor(Function() Not Window.Form.AnimationTimer.Enabled)
         Window.Run(Sub()
                        For Each Cell In {10, 34, 59, 33, 84, 58, 57}
                            Assert.Equal(ColorDarker(Palette.Water, 100), ColourCell(Cell))
@@ -40,7 +40,7 @@ Public Class RegionTests
                        Window.Form.TitleOutput.Text = "before"
                        Window.Click(Window.Form.Label213)
                    End Sub)
-        Window.WaitFor(Function() Not Window.Form.Timer1.Enabled)
+        Window.WaitFor(Function() Not Window.Form.AnimationTimer.Enabled)
         Window.Run(Sub()
                        Assert.Equal("before", Window.Form.TitleOutput.Text)
                        Assert.Equal(Palette.Spirit, ColourCell(213))
@@ -51,13 +51,13 @@ Public Class RegionTests
     Public Sub CentreOfTheCrossSpellsAllRegions()
         Dim Interval = 0
         Window.Run(Sub()
-                       Interval = Window.Form.Timer1.Interval
-                       Window.Form.Timer1.Interval = 1
+                       Interval = Window.Form.AnimationTimer.Interval
+                       Window.Form.AnimationTimer.Interval = 1
                        Window.Click(Window.Form.Label338)
                    End Sub)
-        Window.WaitFor(Function() Not Window.Form.Timer1.Enabled)
+        Window.WaitFor(Function() Not Window.Form.AnimationTimer.Enabled)
         Window.Run(Sub()
-                       Window.Form.Timer1.Interval = Interval
+                       Window.Form.AnimationTimer.Interval = Interval
                        ' The last region converted is a Spirit one.
                        Dim Spelt = ColorDarker(Color.White, 100)
                        For Region = 1 To 95

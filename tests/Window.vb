@@ -23,7 +23,7 @@ Friend Module Window
                 UiThread.IsBackground = True
                 UiThread.Start()
                 If Not Shown.Wait(60000) Then Throw New TimeoutException("MainForm did not open")
-                Form.Invoke(Sub() StartColours = {Form.WaterButton.BackColor, Form.FireButton.BackColor, Form.EarthButton.BackColor, Form.AirButton.BackColor, Form.Button30.BackColor})
+                Form.Invoke(Sub() StartColours = {Form.WaterButton.BackColor, Form.FireButton.BackColor, Form.EarthButton.BackColor, Form.AirButton.BackColor, Form.SpiritButton.BackColor})
             End If
         End SyncLock
         Form.Invoke(Steps)
@@ -47,7 +47,7 @@ Friend Module Window
     ''' animation.
     ''' </summary>
     Public Sub Restore()
-        Form.Timer1.Stop()
+        Form.AnimationTimer.Stop()
         Form.Zoom.Value = 8
         Water(StartColours(0))
         Fire(StartColours(1))
