@@ -129,7 +129,6 @@ Partial Module Module1
             Next
             Animatron(98) = ""
         Else
-            Dim tmp As Integer = PartiumNumber(N)
             AnimatePartiumTerrae(N)
         End If
     End Sub

@@ -1,7 +1,7 @@
 Partial Module Module1
 
     Public Sub SetPlanet(ByVal Planet As String)
-        Dim RulingPlanet, HourNo, CurrentPlanet As Integer
+        Dim RulingPlanet, CurrentPlanet As Integer
         Dim PlanetText As String
         MainForm.RefreshSunset()
         'Sets the position of the Planetary time pointer bar to the selected planet
@@ -96,7 +96,6 @@ Partial Module Module1
     ''' </summary>
     Public Function ColorDarker(ByVal Colour As Color, ByVal Gradient As Integer) As Color
         Dim R, G, B, A As Integer
-        Dim Colour2 As Color
         A = Colour.A
         R = Colour.R - Gradient
         G = Colour.G - Gradient
@@ -109,8 +108,7 @@ Partial Module Module1
         If G > 255 Then G = 255
         If B < 0 Then B = 0
         If B > 255 Then B = 255
-        Colour2 = Color.FromArgb(A, R, G, B)
-        Return Colour2
+        Return Color.FromArgb(A, R, G, B)
     End Function
     
 End Module
