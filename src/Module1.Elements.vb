@@ -10,7 +10,6 @@ Partial Module Module1
         MainForm.WaterButton.BackColor = Colore
         Dim I As Integer
         Dim Finale As Integer
-#Disable Warning BC42016 ' Conversione implicita da "Integer" a "Decimal".
         ' Finale is the last cell of one row's block. 12 covers cells 1 to 12, then 37 covers 26
         ' to 37, and so on up to 312 covering 301 to 312, which makes 13 rows.
         Finale = 12
