@@ -9,22 +9,34 @@ Imports System.Threading
 Friend Module Window
     Public Form As MainForm
     Private StartColours As Color()
+    Private Opened As ManualResetEventSlim
+    Private Failure As Exception
 
     Public Sub Run(ByVal Steps As Action)
         SyncLock GetType(Window)
-            If Form Is Nothing Then
-                Dim Shown As New ManualResetEventSlim()
+            If Opened Is Nothing Then
+                Opened = New ManualResetEventSlim()
                 Dim UiThread As New Thread(Sub()
-                                               Form = Magick_Lab.My.MyProject.Forms.MainForm
-                                               AddHandler Form.Shown, Sub() Shown.Set()
-                                               Application.Run(Form)
+                                               Try
+                                                   Form = Magick_Lab.My.MyProject.Forms.MainForm
+                                                   AddHandler Form.Shown, Sub()
+                                                                              StartColours = {Form.WaterButton.BackColor, Form.FireButton.BackColor, Form.EarthButton.BackColor, Form.AirButton.BackColor, Form.SpiritButton.BackColor}
+                                                                              Opened.Set()
+                                                                          End Sub
+                                                   Application.Run(Form)
+                                               Catch ex As Exception
+                                                   Failure = ex
+                                                   Opened.Set()
+                                               End Try
                                            End Sub)
                 UiThread.SetApartmentState(ApartmentState.STA)
                 UiThread.IsBackground = True
                 UiThread.Start()
-                If Not Shown.Wait(60000) Then Throw New TimeoutException("MainForm did not open")
-                Form.Invoke(Sub() StartColours = {Form.WaterButton.BackColor, Form.FireButton.BackColor, Form.EarthButton.BackColor, Form.AirButton.BackColor, Form.SpiritButton.BackColor})
+                Opened.Wait(60000)
             End If
+            ' The window is opened once: a later test fails at once with the first one's reason.
+            If Not Opened.IsSet Then Throw New TimeoutException("MainForm did not open")
+            If Failure IsNot Nothing Then Throw New InvalidOperationException("MainForm did not open", Failure)
         End SyncLock
         Form.Invoke(Steps)
     End Sub
